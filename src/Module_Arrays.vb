@@ -920,11 +920,10 @@ end_of_pole_pole_loop:
     ''' </summary>
     Function check_if_any_elect_is_bad(ByVal c1 As Integer, ByVal c2 As Integer, ByVal p1 As Integer, ByVal p2 As Integer, ByVal Nlimit As Integer) As Boolean
         check_if_any_elect_is_bad = False
-        ' Or evaluates both operands, so unused_electrodes is read at the index even when it
-        ' exceeds Nlimit.
-        If c1 > 0 Then If unused_electrodes(c1) > 0 Or c1 > Nlimit Then Return True
-        If c2 > 0 Then If unused_electrodes(c2) > 0 Or c2 > Nlimit Then Return True
-        If p1 > 0 Then If unused_electrodes(p1) > 0 Or p1 > Nlimit Then Return True
-        If p2 > 0 Then If unused_electrodes(p2) > 0 Or p2 > Nlimit Then Return True
+        ' OrElse tests Nlimit first, so unused_electrodes is never read past the line.
+        If c1 > 0 Then If c1 > Nlimit OrElse unused_electrodes(c1) > 0 Then Return True
+        If c2 > 0 Then If c2 > Nlimit OrElse unused_electrodes(c2) > 0 Then Return True
+        If p1 > 0 Then If p1 > Nlimit OrElse unused_electrodes(p1) > 0 Then Return True
+        If p2 > 0 Then If p2 > Nlimit OrElse unused_electrodes(p2) > 0 Then Return True
     End Function
 End Module

@@ -45,6 +45,8 @@ Friend Class FormUnused_ele
                 If Check1(i - 1).CheckState = System.Windows.Forms.CheckState.Checked Then
                     unused_electrodes(i) = 1
                     Nunused_electrodes = Nunused_electrodes + 1
+                Else
+                    unused_electrodes(i) = 0
                 End If
             Next i
 
@@ -56,6 +58,8 @@ Friend Class FormUnused_ele
                     ' 2) sets unused_electrodes(67).
                     unused_electrodes(i + 64) = 1
                     Nunused_electrodes = Nunused_electrodes + 1
+                Else
+                    unused_electrodes(i + 64) = 0
                 End If
             Next i
 

@@ -28,6 +28,8 @@ Partial Class FormMain
         Me.ButtonAddNote = New System.Windows.Forms.Button()
         Me.ButtonWellLog = New System.Windows.Forms.Button()
         Me.ButtonKeyboard = New System.Windows.Forms.Button()
+        Me.ButtonWIFI = New System.Windows.Forms.Button()
+        Me.LabelWIFI = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'ButtonArrays
@@ -84,17 +86,36 @@ Partial Class FormMain
         Me.ButtonKeyboard.Text = "Keyboard"
         Me.ButtonKeyboard.UseVisualStyleBackColor = True
         '
+        'ButtonWIFI
+        '
+        Me.ButtonWIFI.Location = New System.Drawing.Point(24, 312)
+        Me.ButtonWIFI.Name = "ButtonWIFI"
+        Me.ButtonWIFI.Size = New System.Drawing.Size(220, 36)
+        Me.ButtonWIFI.TabIndex = 6
+        Me.ButtonWIFI.Text = "Connect WIFI"
+        Me.ButtonWIFI.UseVisualStyleBackColor = True
+        '
+        'LabelWIFI
+        '
+        Me.LabelWIFI.Location = New System.Drawing.Point(24, 354)
+        Me.LabelWIFI.Name = "LabelWIFI"
+        Me.LabelWIFI.Size = New System.Drawing.Size(220, 20)
+        Me.LabelWIFI.TabIndex = 7
+        Me.LabelWIFI.Text = "WIFI not connected"
+        '
         'FormMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(268, 312)
+        Me.ClientSize = New System.Drawing.Size(268, 386)
         Me.Controls.Add(Me.ButtonArrays)
         Me.Controls.Add(Me.ButtonUnused)
         Me.Controls.Add(Me.ButtonMultiUnits)
         Me.Controls.Add(Me.ButtonAddNote)
         Me.Controls.Add(Me.ButtonWellLog)
         Me.Controls.Add(Me.ButtonKeyboard)
+        Me.Controls.Add(Me.ButtonWIFI)
+        Me.Controls.Add(Me.LabelWIFI)
         Me.Name = "FormMain"
         Me.Text = "zzprs"
         Me.ResumeLayout(False)
@@ -106,4 +127,6 @@ Partial Class FormMain
     Friend WithEvents ButtonAddNote As Button
     Friend WithEvents ButtonWellLog As Button
     Friend WithEvents ButtonKeyboard As Button
+    Friend WithEvents ButtonWIFI As Button
+    Friend WithEvents LabelWIFI As Label
 End Class

@@ -1,5 +1,6 @@
 ''' <summary>
-''' The main window: each button opens one screen of the program modally.
+''' The main window: each button opens one screen of the program modally, or links to the
+''' instrument's WIFI controller.
 ''' </summary>
 Public Class FormMain
 
@@ -25,5 +26,14 @@ Public Class FormMain
 
     Private Sub ButtonKeyboard_Click(sender As Object, e As EventArgs) Handles ButtonKeyboard.Click
         Dialog.ShowDialog()
+    End Sub
+
+    Private Sub ButtonWIFI_Click(sender As Object, e As EventArgs) Handles ButtonWIFI.Click
+        link_WIFI()
+        LabelWIFI.Text = If(is_WIFI_connectted(), "WIFI connected", "WIFI not connected")
+    End Sub
+
+    Private Sub FormMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        close_WIFI()
     End Sub
 End Class

@@ -29,7 +29,10 @@ Module Module_WIFI
             End If
 
             Try
-                WIFI_socket.Connect("10.10.100.254", 8899)
+                ' The controller's address and port are settings, WIFI_address and WIFI_port in the
+                ' program's config file.
+                WIFI_socket.Connect(System.Configuration.ConfigurationManager.AppSettings("WIFI_address"),
+                                    CInt(System.Configuration.ConfigurationManager.AppSettings("WIFI_port")))
                 link_WIFI = True
 
                 is_MCU_opened = True

@@ -23,4 +23,19 @@ Public Class StartTests
         Assert.Throws(Of IO.IOException)(Sub() output_current_time_20("log closed"))
     End Sub
 
+    <Fact>
+    Sub Multiple_units_opens_from_the_main_window_and_QUIT_closes_it()
+        Dim shown As Boolean = False
+        InProgram(Sub()
+                      WhenShown(Function(window) TypeOf window Is FormMultiUnits_process,
+                                Sub(window)
+                                    shown = True
+                                    CType(window, FormMultiUnits_process).ButtonQuit.PerformClick()
+                                End Sub)
+                      Global.zz_prs.My.MyProject.Forms.FormMain.ButtonMultiUnits.PerformClick()
+                      Assert.False(Global.zz_prs.My.MyProject.Forms.FormMultiUnits_process.Visible)
+                  End Sub)
+        Assert.True(shown)
+    End Sub
+
 End Class

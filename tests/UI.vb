@@ -34,6 +34,7 @@ Module UI
         Array.Clear(nAB_arrays, 0, nAB_arrays.Length)
         Array.Clear(unused_electrodes, 0, unused_electrodes.Length)
         Nunused_electrodes = 0
+        unused_elec_unit1 = True
         crosshole = False
         crosshole2 = False
         OnIdle(Sub()

@@ -14,6 +14,10 @@ Public Class UnusedElectrodesTests
 
     <Fact>
     Sub Update_ticks_the_ranges_within_the_unit_and_first_unticks_the_ranges_it_applied_last()
+        InProgram(AddressOf Update_ticks_the_ranges)
+    End Sub
+
+    Private Sub Update_ticks_the_ranges()
         Dim form As New FormUnused_ele
         form.Show()
         Update(form, "3", "5", "0", "2")
@@ -30,7 +34,10 @@ Public Class UnusedElectrodesTests
 
     <Fact>
     Sub OK_stores_exactly_the_ticked_electrodes_and_Cancel_stores_nothing()
-        Array.Clear(unused_electrodes, 0, unused_electrodes.Length)
+        InProgram(AddressOf OK_stores_the_ticked_electrodes)
+    End Sub
+
+    Private Sub OK_stores_the_ticked_electrodes()
         Dim form As New FormUnused_ele
         form.Show()
         form.ButRmCable2.PerformClick()
@@ -66,7 +73,6 @@ Public Class UnusedElectrodesTests
         form = New FormUnused_ele
         form.Show()
         form.CommandOK.PerformClick()
-        unused_elec_unit1 = True
         Assert.Equal(0S, unused_electrodes(67))
         Assert.Equal(0S, Nunused_electrodes)
     End Sub

@@ -4,16 +4,13 @@
 ''' </summary>
 Public Class WifiTests
 
-    Private Shared ReadOnly device As Threading.Thread = StartDevice()
-
-    Private Shared Function StartDevice() As Threading.Thread
+    Shared Sub New()
         Dim port As String = Configuration.ConfigurationManager.AppSettings("WIFI_port")
-        Dim thread As New Threading.Thread(Sub() WifiDevice.WifiDevice.Main({port}))
-        thread.IsBackground = True
-        thread.Start()
+        Dim device As New Threading.Thread(Sub() WifiDevice.WifiDevice.Main({port}))
+        device.IsBackground = True
+        device.Start()
         Threading.Thread.Sleep(300)
-        Return thread
-    End Function
+    End Sub
 
     <Fact>
     Sub Connect_WIFI_on_the_main_window_links_and_closing_the_window_unlinks()

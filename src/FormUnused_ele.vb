@@ -76,7 +76,7 @@ Friend Class FormUnused_ele
     ''' </summary>
     Private Sub ComUpdate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComUpdate.Click
         Dim i As Object
-
+        Dim n As Short
 
         ' clear previously check boxes
         If set1_e >= set1_s And set1_s > 0 Then
@@ -90,9 +90,9 @@ Friend Class FormUnused_ele
                 Check1(i - 1).CheckState = VB6.CheckState.Unchecked
             Next i
         End If
-        ' A set with an empty From or To is skipped, but its last range stays stored and is
-        ' cleared again on the next Update.
-        If TextFrom1.Text = "" Or TextTo1.Text = "" Then GoTo trys2
+        ' A set whose From or To is empty or not a whole number from -32768 to 32767 is skipped,
+        ' but its last range stays stored and is cleared again on the next Update.
+        If Not Short.TryParse(TextFrom1.Text, n) Or Not Short.TryParse(TextTo1.Text, n) Then GoTo trys2
         set1_s = CShort(TextFrom1.Text)
         ' The range is clamped to 1..Nele_unit, so 0 to 200 with Nele_unit 64 ticks 1 to 64.
         If set1_s < 1 Then set1_s = 1
@@ -106,7 +106,7 @@ Friend Class FormUnused_ele
         Next i
 
 trys2:
-        If TextFrom2.Text = "" Or TextTo2.Text = "" Then GoTo FinSub
+        If Not Short.TryParse(TextFrom2.Text, n) Or Not Short.TryParse(TextTo2.Text, n) Then GoTo FinSub
         set2_s = CShort(TextFrom2.Text)
         If set2_s < 1 Then set2_s = 1
         set2_e = CShort(TextTo2.Text)

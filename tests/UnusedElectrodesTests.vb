@@ -28,6 +28,9 @@ Public Class UnusedElectrodesTests
         Assert.Equal("8", Ticked(form))
         Update(form, "60", "200", "", "")
         Assert.Equal("8,60,61,62,63,64", Ticked(form))
+        ' A From or To that is no whole number, or past a Short, skips its set like an empty one.
+        Update(form, "abc", "5", "1", "99999")
+        Assert.Equal("8", Ticked(form))
         Assert.False(form._Check1_64.Visible Or form._Check1_95.Visible Or form.ButRmCable3.Visible)
         form.Close()
     End Sub

@@ -246,7 +246,7 @@ jump1:
         ' Removing points with unused electrodes can lower the count, so n is read back before the
         ' totals are shown.
         n = nABMN_arrays(ia)
-        _TextTotalPoints_1.Text = ""
+        _TextTotalPoints_0.Text = ""
         ' Each point here stands for total_electrode - 3 readings.
         TextTotalPoints(ia - 1).Text = CStr(n * (total_electrode - 3))
         Text_NABMN_ZZsurface.Text = (n * (total_electrode - 3))

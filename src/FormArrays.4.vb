@@ -421,7 +421,9 @@ step50:
         my_own_array_file_name = max
 
         ' File number 9 and the array type nu = 9 are separate uses of the same number. The own
-        ' layout's count box is TextTotalPoints index 8.
+        ' layout's count box is TextTotalPoints index 8. A file left open by an earlier read that
+        ' failed part way is closed first.
+        FileClose(9)
         FileOpen(9, max, OpenMode.Input)
         nu = 9
 

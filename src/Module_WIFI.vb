@@ -53,7 +53,7 @@ Module Module_WIFI
             MsgBox("Connection failed, Stop. Restart this program.")
             End
         Else
-
+            link_WIFI = True
         End If
 
     End Function
@@ -112,9 +112,9 @@ Module Module_WIFI
                     lost_data = False
                     Exit Function
                 Else
+                    MsgBox("Did not get enough data in read_WIFI_data.  " & Nbytes & "  " & N1)
                     Nbytes = N1
                     wait_time_ms = 0
-                    MsgBox("Did not get enough data in read_WIFI_data.  " & Nbytes & "  " & N1)
                     read_WIFI_data = False
                     lost_data = True
                     Exit Function

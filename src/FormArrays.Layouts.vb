@@ -26,8 +26,8 @@ Partial Friend Class FormArrays
 
         Call create_wenner_array(nlevel, total_electrode, nABMN_raw, ABMN, xz)
 
-        ' File number 20 must already be open for output, otherwise PrintLine throws.
-        PrintLine(20, "wenner array:      No.          A           B            M            N ")
+        ' The log, file log_file_no, must already be open for output, otherwise PrintLine throws.
+        PrintLine(log_file_no, "wenner array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -38,10 +38,10 @@ Partial Friend Class FormArrays
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "wenner array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "wenner array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         n_this_array = nABMN_raw
         nABMN_arrays(j) = n_this_array
 
@@ -84,7 +84,7 @@ Partial Friend Class FormArrays
 
         Call create_Schlumberger_array(arrays_paras(j), total_electrode, nABMN_raw, ABMN, xz)
 
-        PrintLine(20, "Schlumberger array:      No.          A           B            M            N ")
+        PrintLine(log_file_no, "Schlumberger array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -93,10 +93,10 @@ Partial Friend Class FormArrays
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "Schlumberger array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "Schlumberger array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         n_this_array = nABMN_raw
         nABMN_arrays(j) = n_this_array
 
@@ -130,7 +130,7 @@ Partial Friend Class FormArrays
 
         Call create_DPDP_array(arrays_paras(j), total_electrode, nABMN_raw, ABMN, xz)
 
-        PrintLine(20, "DPDP array:      No.          A           B            M            N ")
+        PrintLine(log_file_no, "DPDP array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -139,10 +139,10 @@ Partial Friend Class FormArrays
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "DPDP array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "DPDP array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         n_this_array = nABMN_raw
         nABMN_arrays(j) = n_this_array
 
@@ -176,7 +176,7 @@ Partial Friend Class FormArrays
 
         Call create_BPBP_array(s, total_electrode, nABMN_raw, ABMN, xz)
 
-        PrintLine(20, "BPBP array:      No.          A           B            M            N ")
+        PrintLine(log_file_no, "BPBP array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -185,10 +185,10 @@ Partial Friend Class FormArrays
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "BPBP array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "BPBP array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         n_this_array = nABMN_raw
         nABMN_arrays(j) = n_this_array
 
@@ -222,7 +222,7 @@ Partial Friend Class FormArrays
 
         Call create_gradient_array(o, total_electrode, nABMN_raw, ABMN, xz)
 
-        PrintLine(20, "Gradient array:      No.          A           B            M            N ")
+        PrintLine(log_file_no, "Gradient array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -231,10 +231,10 @@ Partial Friend Class FormArrays
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "gradient array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "gradient array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         n_this_array = nABMN_raw
         nABMN_arrays(j) = n_this_array
 
@@ -289,7 +289,7 @@ Partial Friend Class FormArrays
                     ' 2.5) = 3.0.
                     x = (c1 + c2) / 2
                     z = 0.5 * ((c2 - c1) / 2 + (p2 - p1) / 2)
-                    PrintLine(20, "VES array:", i, c1, c2, p1, p2, x, z)
+                    PrintLine(log_file_no, "VES array:", i, c1, c2, p1, p2, x, z)
                     arrays(j, i, 1) = c1
                     arrays(j, i, 2) = c2
                     arrays(j, i, 3) = p1
@@ -324,7 +324,7 @@ step50:
 
         Call create_pole_dipole_x2_array(arrays_paras(j), total_electrode, nABMN_raw, ABMN, xz)
 
-        PrintLine(20, "Pole-dipole array:      No.          A           B            M            N ")
+        PrintLine(log_file_no, "Pole-dipole array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -333,10 +333,10 @@ step50:
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "pole-dipole array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "pole-dipole array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         i = nABMN_raw
         nABMN_arrays(j) = i
 
@@ -367,7 +367,7 @@ step50:
 
         Call create_pole_pole_array(nlevel, total_electrode, nABMN_raw, ABMN, xz)
 
-        PrintLine(20, "Pole-pole array:      No.          A           B            M            N ")
+        PrintLine(log_file_no, "Pole-pole array:      No.          A           B            M            N ")
         For nABMN = 1 To nABMN_raw
             arrays(j, nABMN, 1) = ABMN(1, nABMN) ' copy the arrray
             arrays(j, nABMN, 2) = ABMN(2, nABMN) ' copy the arrray
@@ -376,10 +376,10 @@ step50:
             arrays_posi(j, nABMN, 3) = Cal_gf4ABMN_1D_int(ABMN(1, nABMN), ABMN(2, nABMN), ABMN(3, nABMN), ABMN(4, nABMN))
             arrays_posi(j, nABMN, 1) = xz(1, nABMN) ' center point x for this ABMN
             arrays_posi(j, nABMN, 2) = xz(2, nABMN) ' center point z
-            PrintLine(20, "pole-pole array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
+            PrintLine(log_file_no, "pole-pole array:", nABMN, arrays(j, nABMN, 1), arrays(j, nABMN, 2), arrays(j, nABMN, 3), arrays(j, nABMN, 4))
         Next nABMN
 
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         i = nABMN_raw
         nABMN_arrays(j) = i
 
@@ -466,7 +466,7 @@ step50:
             Input(9, c2)
             Input(9, p1)
             Input(9, p2)
-            PrintLine(20, "My_own array:", i, c1, c2, p1, p2)
+            PrintLine(log_file_no, "My_own array:", i, c1, c2, p1, p2)
 
             ' Collect distinct current pairs with a linear search. (1, 2) and (2, 1) count as
             ' different pairs. The first pair seeds slot 1 directly.

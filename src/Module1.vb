@@ -284,7 +284,7 @@ Module Module1
 
         ncase0 = Ncase
         Call create_ZZ_surface_array(ncase0, nele, n, lababbb, xxx)
-        PrintLine(20, "ALNOVIK surface array:     No.          A           B")
+        PrintLine(log_file_no, "ALNOVIK surface array:     No.          A           B")
 
         For NP = 1 To n
             arrays(1, NP, 1) = lababbb(1, NP)
@@ -295,11 +295,11 @@ Module Module1
             ' gives 5 and 2.
             arrays_posi(1, NP, 1) = (lababbb(1, NP) + lababbb(2, NP)) / 2
             arrays_posi(1, NP, 2) = (lababbb(2, NP) - lababbb(1, NP)) / 2 / 2
-            PrintLine(20, "ALNOVIK surface array:", NP, arrays(1, NP, 1), arrays(1, NP, 2))
+            PrintLine(log_file_no, "ALNOVIK surface array:", NP, arrays(1, NP, 1), arrays(1, NP, 2))
 
 
         Next NP
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         nABMN_arrays(1) = n
         ' Filtering must come before find_NAB_for_this_array, so disconnected electrodes never
         ' enter AB_arrays(1).
@@ -325,7 +325,7 @@ Module Module1
         Dim n As Integer
 
         Call create_ZZ_crosshole_array(ncase1, nele, n, lababbb)
-        PrintLine(20, "ALNOVIK crosshole array:     No.          A           B")
+        PrintLine(log_file_no, "ALNOVIK crosshole array:     No.          A           B")
 
         For NP = 1 To n
             arrays(1, NP, 1) = lababbb(1, NP)
@@ -334,11 +334,11 @@ Module Module1
             AB_arrays(1, NP, 2) = lababbb(2, NP)
             arrays_posi(1, NP, 1) = 0
             arrays_posi(1, NP, 2) = 0
-            PrintLine(20, "ALNOVIK crosshole array:", NP, arrays(1, NP, 1), arrays(1, NP, 2))
+            PrintLine(log_file_no, "ALNOVIK crosshole array:", NP, arrays(1, NP, 1), arrays(1, NP, 2))
 
 
         Next NP
-        PrintLine(20, "*************************************************************")
+        PrintLine(log_file_no, "*************************************************************")
         nABMN_arrays(1) = n
 
         Call remove_points_with_unused_electrodes(1)
@@ -685,8 +685,8 @@ Module Module1
         Dim SR As Object
 
         SR = TimeOfDay
-        ' Needs file number 20 opened with FileOpen; otherwise PrintLine throws.
-        PrintLine(20, str1, SR)
+        ' Needs the log, file log_file_no, opened with FileOpen; otherwise PrintLine throws.
+        PrintLine(log_file_no, str1, SR)
     End Sub
 
     Public NcurrentABMN As Integer
@@ -776,7 +776,7 @@ Module Module1
         current_pairs(ncurrent_pairs, 2) = bb
 
         ' The logged index is zero-based, one less than the slot used.
-        PrintLine(20, "AB pairs", ncurrent_pairs - 1, aa, bb)
+        PrintLine(log_file_no, "AB pairs", ncurrent_pairs - 1, aa, bb)
 
     End Sub
     Function check_if_this_AB_are_unused_electrodes(aaa As Short, bbb As Short) As Boolean

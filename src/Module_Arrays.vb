@@ -192,8 +192,8 @@ next_line:
                 xz(1, iabmn) = 0.5 * (0.5 * (c1 + c2) + 0.5 * (p1 + p2)) 'center point
                 xz(2, iabmn) = 0.5 * System.Math.Abs(p2 - c1) 'half spac.
 
-                ' Writes to file number 20, which must be open before this routine runs.
-                PrintLine(20, "bipole-bipole array:", iabmn, c1, c2, p1, p2, xz(1, iabmn), xz(2, iabmn))
+                ' Writes to the log, file log_file_no, which must be open before this routine runs.
+                PrintLine(log_file_no, "bipole-bipole array:", iabmn, c1, c2, p1, p2, xz(1, iabmn), xz(2, iabmn))
 
                 ABMN(1, iabmn) = c1
                 ABMN(2, iabmn) = c2
@@ -242,8 +242,8 @@ end_of_schlumberger_loop:
                     xz(1, iabmn) = 0.25 * (p1 + p2 + c1 + c2) 'center point
                     xz(2, iabmn) = 0.25 * System.Math.Abs(c1 + p1 - (p2 + c2)) 'half spac.
 
-                    ' Writes to file number 20, which must be open before this routine runs.
-                    PrintLine(20, "bipole-bipole array:", iabmn, c1, c2, p1, p2, xz(1, iabmn), xz(2, iabmn))
+                    ' Writes to the log, file log_file_no, which must be open before this routine runs.
+                    PrintLine(log_file_no, "bipole-bipole array:", iabmn, c1, c2, p1, p2, xz(1, iabmn), xz(2, iabmn))
 
                     ABMN(1, iabmn) = c1
                     ABMN(2, iabmn) = c2

@@ -104,10 +104,10 @@ Module Module_WIFI
                 N1 = WIFI_socket.Receive(bytes, Nbytes, SocketFlags.None)
                 ' Counts every receive attempt, short ones included.
                 N_block64 = N_block64 + 1
-                PrintLine(20, " read WIFI data:  ", Nbytes, N1, N_block64)
+                PrintLine(log_file_no, " read WIFI data:  ", Nbytes, N1, N_block64)
 
                 If N1 = Nbytes Then
-                    PrintLine(20, "read one block--WIFI ", N1)
+                    PrintLine(log_file_no, "read one block--WIFI ", N1)
                     read_WIFI_data = True
                     lost_data = False
                     Exit Function

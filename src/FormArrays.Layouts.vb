@@ -409,9 +409,9 @@ step50:
         End With
         i = OpenFileDialog.ShowDialog
 
-        ' 2 is DialogResult.Cancel; closing the dialog also returns it, and then nothing is read
-        ' or changed.
-        If i = 2 Then
+        ' Closing the dialog also returns DialogResult.Cancel, and then nothing is read or
+        ' changed.
+        If i = DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -453,11 +453,11 @@ step50:
 
         c3 = 0
         For i = 1 To n
-            ' When i reaches 8001, n is cut to 8000 and the loop ends. For example, a file
-            ' declaring 9000 points yields 8000, and the rest are never read.
-            If i > 8000 Then
-                n = 8000
-                MsgBox("Warning: There are too many data points in MY_OWN_ARRAY.  Maximum is " & 8000)
+            ' When i passes maximum_ABMN (8000), n is cut to it and the loop ends. For example, a
+            ' file declaring 9000 points yields 8000, and the rest are never read.
+            If i > maximum_ABMN Then
+                n = maximum_ABMN
+                MsgBox("Warning: There are too many data points in MY_OWN_ARRAY.  Maximum is " & maximum_ABMN)
                 Exit For
             End If
             ' Only A and B are kept. M and N are read to stay in step with the file and are only

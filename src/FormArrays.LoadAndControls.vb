@@ -92,7 +92,7 @@ Partial Friend Class FormArrays
         ' only after the loop.
         docheck = False
 
-        For i As Integer = 1 To 9
+        For i As Integer = 1 To narrays
 
             ' nABMN_arrays is 1-based (1 = ALNOVIK surface, 9 = own), while the check boxes,
             ' total boxes and lookup arrays are 0-based, hence i - 1. A count of zero or less

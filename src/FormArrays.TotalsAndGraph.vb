@@ -146,7 +146,7 @@ Partial Friend Class FormArrays
         '=> so we only need the distance of M-B or M-A then we can know what is (1) or (2)
         Dim a, b, d, e, m, n, g As Single
         Dim pi As Single
-        pi = 3.1415927#
+        pi = Math.PI
         a = Math.Abs(XMM - XAA)
         b = Math.Abs(XMM - XBB)
         d = Math.Abs(XNN - XAA)
@@ -171,7 +171,7 @@ jump1:
         Dim Index As Integer = CheckArrays.GetIndex(eventSender)
         ' While docheck is False, check changes do not recompute anything.
         If docheck = True Then
-            If CheckArrays(Index).CheckState = 1 Then
+            If CheckArrays(Index).CheckState = CheckState.Checked Then
                 Select Case Index
                     Case 0
                         Call ZZ_array()
@@ -203,7 +203,7 @@ jump1:
         Dim ia As Short
         ' Only arrays that already have points are rebuilt. The case numbers must stay in the same
         ' order as the checkbox handler.
-        For ia = 1 To 9
+        For ia = 1 To narrays
             If nABMN_arrays(ia) > 0 Then
                 Select Case ia - 1
                     Case 0 : Call ZZ_array()

@@ -54,12 +54,12 @@ Friend Class FormUnused_ele
 
             For i = 1 To max_electrode
                 If Check1(i - 1).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    ' The second unit's flags sit 64 above the electrode number, so box 3 (index
-                    ' 2) sets unused_electrodes(67).
-                    unused_electrodes(i + 64) = 1
+                    ' The second unit's flags sit Nele_unit (64) above the electrode number, so box
+                    ' 3 (index 2) sets unused_electrodes(67).
+                    unused_electrodes(i + Nele_unit) = 1
                     Nunused_electrodes = Nunused_electrodes + 1
                 Else
-                    unused_electrodes(i + 64) = 0
+                    unused_electrodes(i + Nele_unit) = 0
                 End If
             Next i
 

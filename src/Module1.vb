@@ -197,11 +197,11 @@ Module Module1
         total_ABMN = 0
         total_NAB = 0
 
-        For i = 1 To 9
+        For i = 1 To narrays
             If nABMN_arrays(i) > 0 Then remove_points_with_unused_electrodes(i)
         Next i
 
-        For i = 1 To 9
+        For i = 1 To narrays
             If nABMN_arrays(i) > 0 Then
                 narrays_choose = narrays_choose + 1
 
@@ -217,7 +217,7 @@ Module Module1
 
         total_NAB = 0
 
-        For i = 1 To 9
+        For i = 1 To narrays
             If nABMN_arrays(i) > 0 Then
                 find_NAB_for_this_array(i)
                 total_NAB = total_NAB + nAB_arrays(i)
@@ -471,7 +471,7 @@ Module Module1
         Dim rMA, rMAp, rMB, rMBp, rNA, rNAp, rNB, rNBp As Single
         Dim temp As Single
 
-        pi = 3.1415927
+        pi = Math.PI
 
         ''''''''''''''''''''for M  '''''''''''''''''
         xtemp = XMM - XAA
@@ -548,7 +548,7 @@ Module Module1
         Dim ZMM As Single = 0
         Dim ZNN As Single = 0
 
-        pi = 3.1415927
+        pi = Math.PI
 
         ''''''''''''''''''''for M  '''''''''''''''''
         xtemp = XMM - XAA
@@ -620,7 +620,7 @@ Module Module1
         Dim ZMM As Single = 0
         Dim ZNN As Single = 0
 
-        pi = 3.1415927
+        pi = Math.PI
 
         ''''''''''''''''''''for M  '''''''''''''''''
         xtemp = XMM - XAA

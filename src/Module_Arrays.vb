@@ -723,7 +723,7 @@ end_of_pole_pole_loop:
     ''' </summary>
     Function Cal_gf4ABMN_3D(ByVal XAA As Single, ByVal YAA As Single, ByVal ZAA As Single, ByVal XBB As Single, ByVal YBB As Single, ByVal ZBB As Single, ByVal XMM As Single, ByVal YMM As Single, ByVal ZMM As Single, ByVal XNN As Single, ByVal YNN As Single, ByVal ZNN As Single) As Single
 
-        Dim pi As Single = 3.1415927
+        Dim pi As Single = Math.PI
         Dim DAMP, DAMN, DBMP, DBMN, DANP, DANN, DBNP, DBNN As Single
         Dim GAMNP As Single 'potential resulting from electrodes A M  p
         Dim GAMNN As Single 'potential resulting from electrodes A M  N-
@@ -792,7 +792,7 @@ end_of_pole_pole_loop:
 
     Function Cal_gf4ABMN_2D(ByVal XAA As Single, ByVal ZAA As Single, ByVal XBB As Single, ByVal ZBB As Single, ByVal XMM As Single, ByVal ZMM As Single, ByVal XNN As Single, ByVal ZNN As Single) As Single
 
-        Dim pi As Single = 3.1415927
+        Dim pi As Single = Math.PI
         Dim DAMP, DAMN, DBMP, DBMN, DANP, DANN, DBNP, DBNN As Single
         Dim GAMNP As Single 'potential resulting from electrodes A M  p
         Dim GAMNN As Single 'potential resulting from electrodes A M  N-
@@ -851,7 +851,7 @@ end_of_pole_pole_loop:
 
     Function Cal_gf4ABMN_1D(ByVal XAA As Single, ByVal XBB As Single, ByVal XMM As Single, ByVal XNN As Single) As Single
 
-        Dim pi As Single = 3.1415927
+        Dim pi As Single = Math.PI
         Dim DAMP As Single
         Dim DBMP As Single
         Dim DANP As Single

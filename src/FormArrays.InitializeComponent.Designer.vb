@@ -103,7 +103,7 @@ Partial Class FormArrays
 		Me.NumericUpDownSchlumbM = New System.Windows.Forms.NumericUpDown
 		Me.ButHelpSchlumberger = New System.Windows.Forms.Button
 		Me.Label23 = New System.Windows.Forms.Label
-		Me.ButShclumbergerBack = New System.Windows.Forms.Button
+		Me.ButSchlumbergerBack = New System.Windows.Forms.Button
 		Me.Text_NAB_Schlumberger = New System.Windows.Forms.TextBox
 		Me.Label34 = New System.Windows.Forms.Label
 		Me.Label28 = New System.Windows.Forms.Label
@@ -1599,7 +1599,7 @@ Partial Class FormArrays
 		Me.__SSTab1_4_TabPage3.Controls.Add(Me.NumericUpDownSchlumbM)
 		Me.__SSTab1_4_TabPage3.Controls.Add(Me.ButHelpSchlumberger)
 		Me.__SSTab1_4_TabPage3.Controls.Add(Me.Label23)
-		Me.__SSTab1_4_TabPage3.Controls.Add(Me.ButShclumbergerBack)
+		Me.__SSTab1_4_TabPage3.Controls.Add(Me.ButSchlumbergerBack)
 		Me.__SSTab1_4_TabPage3.Controls.Add(Me.Text_NAB_Schlumberger)
 		Me.__SSTab1_4_TabPage3.Controls.Add(Me.Label34)
 		Me.__SSTab1_4_TabPage3.Controls.Add(Me.Label28)
@@ -1673,15 +1673,15 @@ Partial Class FormArrays
 		Me.Label23.TabIndex = 68
 		Me.Label23.Text = "L="
 		'
-		'ButShclumbergerBack
+		'ButSchlumbergerBack
 		'
-		Me.ButShclumbergerBack.Location = New System.Drawing.Point(847, 15)
-		Me.ButShclumbergerBack.Margin = New System.Windows.Forms.Padding(2)
-		Me.ButShclumbergerBack.Name = "ButShclumbergerBack"
-		Me.ButShclumbergerBack.Size = New System.Drawing.Size(66, 31)
-		Me.ButShclumbergerBack.TabIndex = 67
-		Me.ButShclumbergerBack.Text = "Back"
-		Me.ButShclumbergerBack.UseVisualStyleBackColor = True
+		Me.ButSchlumbergerBack.Location = New System.Drawing.Point(847, 15)
+		Me.ButSchlumbergerBack.Margin = New System.Windows.Forms.Padding(2)
+		Me.ButSchlumbergerBack.Name = "ButSchlumbergerBack"
+		Me.ButSchlumbergerBack.Size = New System.Drawing.Size(66, 31)
+		Me.ButSchlumbergerBack.TabIndex = 67
+		Me.ButSchlumbergerBack.Text = "Back"
+		Me.ButSchlumbergerBack.UseVisualStyleBackColor = True
 		'
 		'Text_NAB_Schlumberger
 		'

@@ -73,7 +73,7 @@ Partial Friend Class FormArrays
 
         TabArrays.SelectedIndex = 3  ' The fourth tab strip is for Schlumberger array
         j = 3 ' this is the array type
-        n_this_array = 0 ' this is the numbelementaryr of data points
+        n_this_array = 0 ' this is the number of data points
 
         ' begin the main work here
         o = NumericUpDownSchlumbM.Value
@@ -121,7 +121,7 @@ Partial Friend Class FormArrays
 
         TabArrays.SelectedIndex = 4 ' The fifth tab strip is for dipole-dipole array
         j = 4 ' this is the array type
-        n_this_array = 0 ' this is the numbelementaryr of data points
+        n_this_array = 0 ' this is the number of data points
 
         ' begin the main work here
         s = NumericUpDownDPDP.Value
@@ -258,7 +258,7 @@ Partial Friend Class FormArrays
         Dim o, s, p, n_electrode As Short
 
         j = 6 ' this is the array type
-        i = 0 ' this is the numbelementaryr of data points
+        i = 0 ' this is the number of data points
 
         ' The level count is fixed here, not taken from a control.
         nlevel = 20
@@ -416,15 +416,15 @@ step50:
         End If
 
         ' save the file name in the text file
-        Dim max As String = OpenFileDialog.FileName
-        TextFileNameMyOwn.Text = max
-        my_own_array_file_name = max
+        Dim file_name As String = OpenFileDialog.FileName
+        TextFileNameMyOwn.Text = file_name
+        my_own_array_file_name = file_name
 
         ' File number 9 and the array type nu = 9 are separate uses of the same number. The own
         ' layout's count box is TextTotalPoints index 8. A file left open by an earlier read that
         ' failed part way is closed first.
         FileClose(9)
-        FileOpen(9, max, OpenMode.Input)
+        FileOpen(9, file_name, OpenMode.Input)
         nu = 9
 
         ' get rid of the head of the .inv file

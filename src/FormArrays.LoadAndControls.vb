@@ -171,7 +171,7 @@ Partial Friend Class FormArrays
         TabArrays.SelectedIndex = 0
 	End Sub
 	
-	Private Sub ButShclumbergerBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButShclumbergerBack.Click
+	Private Sub ButSchlumbergerBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButSchlumbergerBack.Click
         TabArrays.SelectedIndex = 0
 	End Sub
 	

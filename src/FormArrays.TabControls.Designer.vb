@@ -17,7 +17,7 @@ Partial Class FormArrays
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents ButWennerBack As System.Windows.Forms.Button
     Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents ButShclumbergerBack As System.Windows.Forms.Button
+    Friend WithEvents ButSchlumbergerBack As System.Windows.Forms.Button
     Friend WithEvents Text_NAB_Schlumberger As System.Windows.Forms.TextBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Public WithEvents Label28 As System.Windows.Forms.Label

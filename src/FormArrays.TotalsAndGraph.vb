@@ -47,7 +47,7 @@ Partial Friend Class FormArrays
         'Declare some variables
         Dim myFont As New Font("Arial", 7)
         Dim myBrush As New SolidBrush(Color.Black)
-        Dim offset_y As Single
+        Dim pixels_per_electrode As Single
         Dim a_point As Integer
         Dim i As Integer
         Dim iAB As Long
@@ -63,13 +63,13 @@ Partial Friend Class FormArrays
         ia_temp = total_electrode
         ' The local xx is still 0 here, so the spacing is the width divided by (electrodes + 6).
         ' Example: width 760 and 32 electrodes give 20 pixels per electrode.
-        offset_y = (xlong_Arrays - xx) / (ia_temp + 6)
+        pixels_per_electrode = (xlong_Arrays - xx) / (ia_temp + 6)
         ' This leaves a 3.5-spacing margin before electrode 1.
-        xx = 3.5 * offset_y
-        y1 = 0.9 * offset_y
+        xx = 3.5 * pixels_per_electrode
+        y1 = 0.9 * pixels_per_electrode
         y0 = zlong_Arrays / 15
         x1 = xx
-        x2 = xx + (total_electrode - 1) * offset_y
+        x2 = xx + (total_electrode - 1) * pixels_per_electrode
         y2 = y0
         a_point = y0 + y1 * 10
         MyPen.Color = System.Drawing.Color.FromArgb(255, 0, 0)
@@ -80,7 +80,7 @@ Partial Friend Class FormArrays
         ' A tick and label is drawn every 8th electrode. Two-digit labels are shifted further left
         ' so they stay centred.
         For ivar = 8 To total_electrode Step 8
-            x1 = xx + offset_y * (ivar - 1)
+            x1 = xx + pixels_per_electrode * (ivar - 1)
             NGraph4oneArray(ia - 1).DrawLine(MyPen, x1, y0 + 5, x1, y0 - 5)
             If (ivar < 10) Then
                 NGraph4oneArray(ia - 1).DrawString(ivar, myFont, myBrush, x1 - 3, y0 - 18)
@@ -92,7 +92,7 @@ Partial Friend Class FormArrays
         top_y = 0
         x1 = xx
         For i = 1 To iAB
-            x1 = xx + offset_y * (arrays_posi(ia, i, 1) - 1.5)
+            x1 = xx + pixels_per_electrode * (arrays_posi(ia, i, 1) - 1.5)
             y2 = y0 + y1 * arrays_posi(ia, i, 2)
             If y2 > top_y Then
                 top_y = y2
@@ -112,7 +112,7 @@ Partial Friend Class FormArrays
         top_y = 0
         x1 = xx
         For i = 1 To iAB
-            x1 = xx + offset_y * (arrays_posi(ia, i, 1) - 1.5)
+            x1 = xx + pixels_per_electrode * (arrays_posi(ia, i, 1) - 1.5)
             y2 = y0 + y1 * arrays_posi(ia, i, 2)
             If y2 > top_y Then
                 top_y = y2
@@ -120,14 +120,14 @@ Partial Friend Class FormArrays
             NGraph4oneArray(ia - 1).FillEllipse(myBrush, x1, y2, 4, 4)
         Next i
         x1 = xx
-        x2 = xx + offset_y * (total_electrode - 1)
+        x2 = xx + pixels_per_electrode * (total_electrode - 1)
         factor_y = 1.5
         For ivar = 5 To y + 1 Step 5
             y2 = y0 + y1 * (ivar + 0.75) * factor_y
         Next ivar
 
         For i = 1 To iAB
-            Me.xx = xx + offset_y * (arrays(ia, i, 1) + arrays(ia, i, 2)) / 2
+            Me.xx = xx + pixels_per_electrode * (arrays(ia, i, 1) + arrays(ia, i, 2)) / 2
             zz = y0 - y1 * Math.Abs(arrays(ia, i, 1) - arrays(ia, i, 2)) / 2
         Next i
         NPictBox4oneArray(ia - 1).Image = Nimage4oneArray(ia - 1)

@@ -268,7 +268,7 @@ Module Module1
 
     End Sub
     ''' <summary>
-    ''' Fills slot 1 of arrays and AB_arrays with the generated current pairs. lababbb holds 1000
+    ''' Fills slot 1 of arrays and AB_arrays with the generated current pairs. AB holds 1000
     ''' pairs, so n above 1000 raises IndexOutOfRangeException. NAB returns n as generated, before
     ''' unused electrodes are removed.
     ''' </summary>
@@ -279,22 +279,22 @@ Module Module1
         Dim ncase0 As Integer
         Dim NP As Short
         Dim n As Integer
-        Dim lababbb(2, 1000) As Integer
-        Dim xxx(2, 1000) As Single
+        Dim AB(2, 1000) As Integer
+        Dim xz(2, 1000) As Single
 
         ncase0 = Ncase
-        Call create_ZZ_surface_array(ncase0, nele, n, lababbb, xxx)
+        Call create_ZZ_surface_array(ncase0, nele, n, AB, xz)
         PrintLine(log_file_no, "ALNOVIK surface array:     No.          A           B")
 
         For NP = 1 To n
-            arrays(1, NP, 1) = lababbb(1, NP)
-            arrays(1, NP, 2) = lababbb(2, NP)
-            AB_arrays(1, NP, 1) = lababbb(1, NP)
-            AB_arrays(1, NP, 2) = lababbb(2, NP)
+            arrays(1, NP, 1) = AB(1, NP)
+            arrays(1, NP, 2) = AB(2, NP)
+            AB_arrays(1, NP, 1) = AB(1, NP)
+            AB_arrays(1, NP, 2) = AB(2, NP)
             ' Stores the AB midpoint and a quarter of the AB separation. Example: A = 1, B = 9
             ' gives 5 and 2.
-            arrays_posi(1, NP, 1) = (lababbb(1, NP) + lababbb(2, NP)) / 2
-            arrays_posi(1, NP, 2) = (lababbb(2, NP) - lababbb(1, NP)) / 2 / 2
+            arrays_posi(1, NP, 1) = (AB(1, NP) + AB(2, NP)) / 2
+            arrays_posi(1, NP, 2) = (AB(2, NP) - AB(1, NP)) / 2 / 2
             PrintLine(log_file_no, "ALNOVIK surface array:", NP, arrays(1, NP, 1), arrays(1, NP, 2))
 
 
@@ -319,19 +319,19 @@ Module Module1
     Sub zz_array_crosshole(ByVal nele As Short, ByRef NAB As Short)
         Dim ncase1 As Short
         Dim NP As Short
-        Dim lababbb(2, 5000) As Integer
+        Dim AB(2, 5000) As Integer
 
         ncase1 = NAB
         Dim n As Integer
 
-        Call create_ZZ_crosshole_array(ncase1, nele, n, lababbb)
+        Call create_ZZ_crosshole_array(ncase1, nele, n, AB)
         PrintLine(log_file_no, "ALNOVIK crosshole array:     No.          A           B")
 
         For NP = 1 To n
-            arrays(1, NP, 1) = lababbb(1, NP)
-            arrays(1, NP, 2) = lababbb(2, NP)
-            AB_arrays(1, NP, 1) = lababbb(1, NP)
-            AB_arrays(1, NP, 2) = lababbb(2, NP)
+            arrays(1, NP, 1) = AB(1, NP)
+            arrays(1, NP, 2) = AB(2, NP)
+            AB_arrays(1, NP, 1) = AB(1, NP)
+            AB_arrays(1, NP, 2) = AB(2, NP)
             arrays_posi(1, NP, 1) = 0
             arrays_posi(1, NP, 2) = 0
             PrintLine(log_file_no, "ALNOVIK crosshole array:", NP, arrays(1, NP, 1), arrays(1, NP, 2))

@@ -29,7 +29,7 @@ Module Module_Arrays
                 ' columns.
                 If iabmn > maximum_ABMN Then
                     iabmn = iabmn - 1
-                    GoTo end_of_schlumberger_loop
+                    GoTo end_of_wenner_loop
                 End If
                 xz(1, iabmn) = 0.5 * (p1 + p2) 'center point
                 xz(2, iabmn) = 0.5 * System.Math.Abs(c2 - c1) 'half spac.
@@ -42,7 +42,7 @@ Module Module_Arrays
 
         GoTo next_line
 
-end_of_schlumberger_loop:
+end_of_wenner_loop:
 
 next_line:
 
@@ -139,7 +139,7 @@ next_line:
                     iabmn = iabmn + 1
                     If iabmn > maximum_ABMN Then
                         iabmn = iabmn - 1
-                        GoTo end_of_schlumberger_loop
+                        GoTo end_of_DPDP_loop
                     End If
 
                     xz(1, iabmn) = 0.5 * (0.5 * (c1 + c2) + 0.5 * (p1 + p2)) 'center point
@@ -155,7 +155,7 @@ next_line:
 
         GoTo next_line
 
-end_of_schlumberger_loop:
+end_of_DPDP_loop:
 
 
 next_line:
@@ -186,7 +186,7 @@ next_line:
                 iabmn = iabmn + 1
                 If iabmn > maximum_ABMN Then
                     iabmn = iabmn - 1
-                    GoTo end_of_schlumberger_loop
+                    GoTo end_of_BPBP_loop
                 End If
 
                 xz(1, iabmn) = 0.5 * (0.5 * (c1 + c2) + 0.5 * (p1 + p2)) 'center point
@@ -203,7 +203,7 @@ next_line:
         Next j
 
 
-end_of_schlumberger_loop:
+end_of_BPBP_loop:
 
         NABMN = iabmn
     End Sub
@@ -236,7 +236,7 @@ end_of_schlumberger_loop:
                     iabmn = iabmn + 1
                     If iabmn > maximum_ABMN Then
                         iabmn = iabmn - 1
-                        GoTo end_of_schlumberger_loop
+                        GoTo end_of_gradient_loop
                     End If
 
                     xz(1, iabmn) = 0.25 * (p1 + p2 + c1 + c2) 'center point
@@ -254,7 +254,7 @@ end_of_schlumberger_loop:
         Next i
 
 
-end_of_schlumberger_loop:
+end_of_gradient_loop:
 
         NABMN = iabmn
     End Sub
@@ -289,7 +289,7 @@ end_of_schlumberger_loop:
                     iabmn = iabmn + 1
                     If iabmn > maximum_ABMN Then
                         iabmn = iabmn - 1
-                        GoTo end_of_square_array_loop
+                        GoTo end_of_pole_dipole_loop
                     End If
 
                     xz(1, iabmn) = 0.5 * (0.5 * (pp + ppp) + c) 'center point
@@ -319,7 +319,7 @@ end_of_schlumberger_loop:
                     iabmn = iabmn + 1
                     If iabmn > maximum_ABMN Then
                         iabmn = iabmn - 1
-                        GoTo end_of_square_array_loop
+                        GoTo end_of_pole_dipole_loop
                     End If
 
                     xz(1, iabmn) = 0.5 * (0.5 * (pp + ppp) + c) 'center point
@@ -335,7 +335,7 @@ end_of_schlumberger_loop:
 
 ' This label lies inside the i loop, so overflow only ends the current dipole length. Each later
 ' length stops again at its first accepted row, keeping the count at maximum_ABMN.
-end_of_square_array_loop:
+end_of_pole_dipole_loop:
 
         Next i
 

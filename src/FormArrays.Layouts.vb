@@ -9,8 +9,8 @@ Partial Friend Class FormArrays
 #End Region 
 
     Private Sub calculate_wenner_array()
-        Dim i, j, n_this_array As Integer
-        Dim p, nABMN As Short
+        Dim j, n_this_array As Integer
+        Dim nABMN As Short
         Dim nABMN_raw As Integer
         Dim ABMN(4, maximum_ABMN) As Integer
         Dim xz(2, maximum_ABMN) As Single
@@ -65,8 +65,8 @@ Partial Friend Class FormArrays
     End Sub
 
     Private Sub Schlumberger()
-        Dim i, j, n_this_array As Integer
-        Dim o, s, p As Short
+        Dim j, n_this_array As Integer
+        Dim o, s As Short
         Dim nABMN, nABMN_raw As Integer
         Dim ABMN(4, maximum_ABMN) As Integer
         Dim xz(2, maximum_ABMN) As Single
@@ -113,8 +113,8 @@ Partial Friend Class FormArrays
     End Sub
 
     Private Sub dpdp()
-        Dim i, j, n_this_array As Integer
-        Dim o, s, p As Short
+        Dim j, n_this_array As Integer
+        Dim o, s As Short
         Dim nABMN, nABMN_raw As Integer
         Dim ABMN(4, maximum_ABMN) As Integer
         Dim xz(2, maximum_ABMN) As Single
@@ -160,8 +160,8 @@ Partial Friend Class FormArrays
     End Sub
 
     Private Sub bpbp()
-        Dim i, j, n_this_array As Integer
-        Dim o, s, p As Short
+        Dim j, n_this_array As Integer
+        Dim s As Short
         Dim nABMN, nABMN_raw As Integer
         Dim ABMN(4, maximum_ABMN) As Integer
         Dim xz(2, maximum_ABMN) As Single
@@ -206,8 +206,8 @@ Partial Friend Class FormArrays
     End Sub
 
     Private Sub gradient()
-        Dim i, j, n_this_array As Integer
-        Dim o, s, p As Short
+        Dim j, n_this_array As Integer
+        Dim o As Short
         Dim nABMN, nABMN_raw As Integer
         Dim ABMN(4, maximum_ABMN) As Integer
         Dim xz(2, maximum_ABMN) As Single
@@ -255,7 +255,7 @@ Partial Friend Class FormArrays
 
     Private Sub VES()
         Dim i, j As Integer
-        Dim o, s, p, n_electrode As Short
+        Dim o, n_electrode As Short
 
         j = 6 ' this is the array type
         i = 0 ' this is the number of data points
@@ -310,7 +310,7 @@ step50:
     End Sub
 
     Private Sub pole_dipole_x2()
-        Dim i, j, o, s, p, nABMN, nABMN_raw As Integer
+        Dim i, j, s, nABMN, nABMN_raw As Integer
         Dim ABMN(4, maximum_ABMN) As Integer
         Dim xz(2, maximum_ABMN) As Single
 
@@ -400,7 +400,7 @@ step50:
     Private Sub get_own_array()
         Dim i, nu, n, k As Short
         Dim c3, c1, c2, p1, p2 As Integer
-        Dim nAB_this_file, text, text2 As String
+        Dim text As String
 
         ' click on the input list bottom,
         With OpenFileDialog
@@ -434,8 +434,7 @@ step50:
         ' simply carries on from there.
         For i = 1 To 1000
             Input(9, text)
-            text2 = Microsoft.VisualBasic.Left(text, 1)
-            If text2 = ":" Then
+            If Microsoft.VisualBasic.Left(text, 1) = ":" Then
                 Exit For
             End If
         Next i
@@ -445,8 +444,7 @@ step50:
         Input(9, n)
         For i = 1 To 1000
             Input(9, text)
-            text2 = Microsoft.VisualBasic.Left(text, 1)
-            If text2 = ":" Then
+            If Microsoft.VisualBasic.Left(text, 1) = ":" Then
                 Exit For
             End If
         Next i

@@ -106,8 +106,6 @@ Partial Friend Class FormArrays
                     ' gives 4 * (32 - 3 - 0) = 116.
                     TextTotalPoints(i - 1).Text = nABMN_arrays(i) * (total_electrode - 3 - Nunused_electrodes)
                     Text_NABMN_ZZsurface.Text = TextTotalPoints(i - 1).Text
-                    Dim nABMN As Integer
-                    nABMN = nABMN_arrays(i)
                     Text_NAB_ZZsurface.Text = nAB_arrays(1)
                     nAB4oneArray(i - 1).Text = nAB_arrays(1)
                     draw_array_graph(1)
@@ -115,13 +113,9 @@ Partial Friend Class FormArrays
                 ElseIf i = 9 Then    'need since nABMN does not equal
                     CheckArrays(i - 1).CheckState = System.Windows.Forms.CheckState.Checked
                     TextTotalPoints(i - 1).Text = nABMN_arrays(i)
-                    Dim nABMN As Integer
-                    nABMN = nABMN_arrays(i)
                 Else
                     CheckArrays(i - 1).CheckState = System.Windows.Forms.CheckState.Checked
                     TextTotalPoints(i - 1).Text = nABMN_arrays(i)
-                    Dim nABMN As Integer
-                    nABMN = nABMN_arrays(i)
                 End If
             End If
 

@@ -22,9 +22,7 @@ Partial Friend Class FormArrays
         ' Each current pair counts total_electrode - 3 - Nunused_electrodes readings. Example: 32
         ' electrodes, 2 unused and 10 pairs give 270.
         TextRealTotalABMN.Text = ncurrent_pairs * (total_electrode - 3 - Nunused_electrodes)
-        Dim scc As String
-        scc = TotalTime
-        TextTimeNeeded.Text = scc
+        TextTimeNeeded.Text = TotalTime
     End Sub
 
     ''' <summary>
@@ -52,7 +50,6 @@ Partial Friend Class FormArrays
         Dim i As Integer
         Dim iAB As Long
         Dim xx As Single, y1 As Single
-        Dim ia_temp As Short
         Dim x1, y2, x2, ivar As Integer
         Dim top_y, y As Single
         Dim y0, factor_y As Single
@@ -60,10 +57,9 @@ Partial Friend Class FormArrays
         ' The graphics, picture boxes and images are indexed from 0, while nABMN_arrays and
         ' arrays_posi are indexed from 1, hence ia - 1.
         NGraph4oneArray(ia - 1).Clear(Color.White)
-        ia_temp = total_electrode
         ' The local xx is still 0 here, so the spacing is the width divided by (electrodes + 6).
         ' Example: width 760 and 32 electrodes give 20 pixels per electrode.
-        pixels_per_electrode = (xlong_Arrays - xx) / (ia_temp + 6)
+        pixels_per_electrode = (xlong_Arrays - xx) / (total_electrode + 6)
         ' This leaves a 3.5-spacing margin before electrode 1.
         xx = 3.5 * pixels_per_electrode
         y1 = 0.9 * pixels_per_electrode
@@ -224,7 +220,7 @@ jump1:
 
     Sub ZZ_array()
         Dim ia As Short
-        Dim n, i As Short
+        Dim n As Short
         Dim temp_array_length As Short
         ia = 1 'for index 0, zz
         ' For crosshole layouts, arrays_paras stores n - 1 instead of the surface array length.

@@ -273,17 +273,12 @@ Module Module1
     ''' unused electrodes are removed.
     ''' </summary>
     Sub ZZ_array_surface(ByVal nele As Short, ByVal Ncase As Short, ByRef NAB As Short)
-        Dim npoints As Short
-        Dim ncase1(10) As Integer
-
-        Dim ncase0 As Integer
         Dim NP As Short
         Dim n As Integer
         Dim AB(2, 1000) As Integer
         Dim xz(2, 1000) As Single
 
-        ncase0 = Ncase
-        Call create_ZZ_surface_array(ncase0, nele, n, AB, xz)
+        Call create_ZZ_surface_array(Ncase, nele, n, AB, xz)
         PrintLine(log_file_no, "ALNOVIK surface array:     No.          A           B")
 
         For NP = 1 To n
@@ -305,8 +300,6 @@ Module Module1
         ' enter AB_arrays(1).
         Call remove_points_with_unused_electrodes(1)
 
-        npoints = nABMN_arrays(1)
-
         Call find_NAB_for_this_array(1)
 
         NAB = n
@@ -317,14 +310,12 @@ Module Module1
     ''' n, taken before unused electrodes are removed. Positions are set to zero.
     ''' </summary>
     Sub zz_array_crosshole(ByVal nele As Short, ByRef NAB As Short)
-        Dim ncase1 As Short
         Dim NP As Short
         Dim AB(2, 5000) As Integer
 
-        ncase1 = NAB
         Dim n As Integer
 
-        Call create_ZZ_crosshole_array(ncase1, nele, n, AB)
+        Call create_ZZ_crosshole_array(NAB, nele, n, AB)
         PrintLine(log_file_no, "ALNOVIK crosshole array:     No.          A           B")
 
         For NP = 1 To n
@@ -674,19 +665,13 @@ Module Module1
 
     '''''''''''''''''''''''''''''''''
     Sub output_current_time6(ByVal str1 As String)
-        Dim SR As Object
-
-        SR = TimeOfDay
         ' Needs file number 6 opened with FileOpen; otherwise PrintLine throws.
-        PrintLine(6, str1, SR)
+        PrintLine(6, str1, TimeOfDay)
     End Sub
     '''''''''''''''''''''''''''''''''
     Sub output_current_time_20(ByVal str1 As String)
-        Dim SR As Object
-
-        SR = TimeOfDay
         ' Needs the log, file log_file_no, opened with FileOpen; otherwise PrintLine throws.
-        PrintLine(log_file_no, str1, SR)
+        PrintLine(log_file_no, str1, TimeOfDay)
     End Sub
 
     Public NcurrentABMN As Integer

@@ -6,7 +6,6 @@ Module Module_Arrays
     ''' </summary>
     Public Sub create_wenner_array(ByVal N As Integer, ByVal Nele As Integer, ByRef NABMN As Integer, ByRef ABMN As Integer(,), ByRef xz As Single(,))
         Dim i, j, k As Short
-        Dim ii, jj, kk, ll As Integer
         Dim c1, c2, p1, p2 As Integer
         Dim iabmn As Integer
 
@@ -51,9 +50,9 @@ next_line:
 
     Public Sub create_Schlumberger_array(ByVal N As Integer, ByVal Nele As Integer, ByRef NABMN As Integer, ByRef ABMN As Integer(,), ByRef xz As Single(,))
         Dim j, k, i As Short
-        Dim ip, kend As Short
+        Dim ip As Short
         Dim c1, c2, p1, p2, iabmn As Integer
-        Dim NMAX, NMAX2, MMAX As Integer
+        Dim NMAX, MMAX As Integer
 
         iabmn = 0
 
@@ -111,9 +110,9 @@ next_line:
     Public Sub create_DPDP_array(ByVal N As Integer, ByVal Nele As Integer, ByRef NABMN As Integer, ByRef ABMN As Integer(,), ByRef xz As Single(,))
 
         Dim j, k, i As Short
-        Dim ip, kend As Short
+        Dim ip As Short
         Dim c1, c2, p1, p2, iabmn As Integer
-        Dim NMAX, NMAX2, MMAX As Integer
+        Dim NMAX, MMAX As Integer
 
         iabmn = 0
 
@@ -165,7 +164,7 @@ next_line:
 
 
     Public Sub create_BPBP_array(ByVal N As Integer, ByVal Nele As Integer, ByRef NABMN As Integer, ByRef ABMN As Integer(,), ByRef xz As Single(,))
-        Dim i, j, k As Short
+        Dim j, k As Short
         Dim c1, c2, p1, p2, iabmn As Integer
         Dim NMAX As Integer
 
@@ -260,10 +259,9 @@ end_of_gradient_loop:
     End Sub
     Public Sub create_pole_dipole_x2_array(ByVal N As Integer, ByVal Nele As Integer, ByRef NABMN As Integer, ByRef ABMN As Integer(,), ByRef xz As Single(,))
         Dim i, j, k As Short
-        Dim ip, kend As Short
-        Dim c1, c2, p1, p2, iabmn As Integer
+        Dim ip As Short
+        Dim c1, iabmn As Integer
         Dim NMAX, MMAX As Integer
-        Dim NNN2 As Short
         Dim c, pp, ppp As Integer
 
         iabmn = 0
@@ -343,7 +341,7 @@ end_of_pole_dipole_loop:
 
     End Sub
     Public Sub create_pole_pole_array(ByVal N As Integer, ByVal Nele As Integer, ByRef NABMN As Integer, ByRef ABMN As Integer(,), ByRef xz As Single(,))
-        Dim i, j, k As Short
+        Dim j, k As Short
         Dim c1, c2, p1, p2, iabmn As Integer
         Dim NMAX As Integer
 
@@ -605,7 +603,7 @@ end_of_pole_pole_loop:
     Public Sub create_ZZ_crosshole_256_scan(ByVal Nele2 As Integer, ByRef NAB2 As Integer, ByRef AB2(,) As Integer)
 
         Dim a, b, iab2 As Integer
-        Dim n1, NT As Integer
+        Dim n1 As Integer
         iab2 = 0
 
         For a = 1 To Nele2 Step 2
@@ -631,7 +629,7 @@ end_of_pole_pole_loop:
     Public Sub create_ZZ_crosshole_1024_scan(ByVal Nele2 As Integer, ByRef NAB2 As Integer, ByRef AB2(,) As Integer)
 
         Dim a, b, iab2 As Integer
-        Dim n1, NT As Integer
+        Dim n1 As Integer
 
 
         iab2 = 0
@@ -657,7 +655,7 @@ end_of_pole_pole_loop:
 
     Public Sub create_ZZ_crosshole_256_cross(ByVal Nele2 As Integer, ByRef NAB2 As Integer, ByRef AB2(,) As Integer)
         Dim a, b, iab2 As Integer
-        Dim n1, NT As Integer
+        Dim n1 As Integer
 
         iab2 = 0
 
@@ -689,7 +687,7 @@ end_of_pole_pole_loop:
     Public Sub create_ZZ_crosshole_1024_cross(ByVal Nele2 As Integer, ByRef NAB2 As Integer, ByRef AB2(,) As Integer)
 
         Dim a, b, iab2 As Integer
-        Dim n1, NT As Integer
+        Dim n1 As Integer
 
         iab2 = 0
 
@@ -724,9 +722,8 @@ end_of_pole_pole_loop:
     Function Cal_gf4ABMN_3D(ByVal XAA As Single, ByVal YAA As Single, ByVal ZAA As Single, ByVal XBB As Single, ByVal YBB As Single, ByVal ZBB As Single, ByVal XMM As Single, ByVal YMM As Single, ByVal ZMM As Single, ByVal XNN As Single, ByVal YNN As Single, ByVal ZNN As Single) As Single
 
         Dim pi As Single = Math.PI
-        Dim DAMP, DAMN, DBMP, DBMN, DANP, DANN, DBNP, DBNN As Single
+        Dim DAMP, DBMP, DANP, DBNP As Single
         Dim GAMNP As Single 'potential resulting from electrodes A M  p
-        Dim GAMNN As Single 'potential resulting from electrodes A M  N-
 
         Dim DX, DY, DZ, DP As Single
         Dim DAP2, DBP2, DAN2, DBN2 As Single
@@ -793,9 +790,8 @@ end_of_pole_pole_loop:
     Function Cal_gf4ABMN_2D(ByVal XAA As Single, ByVal ZAA As Single, ByVal XBB As Single, ByVal ZBB As Single, ByVal XMM As Single, ByVal ZMM As Single, ByVal XNN As Single, ByVal ZNN As Single) As Single
 
         Dim pi As Single = Math.PI
-        Dim DAMP, DAMN, DBMP, DBMN, DANP, DANN, DBNP, DBNN As Single
+        Dim DAMP, DBMP, DANP, DBNP As Single
         Dim GAMNP As Single 'potential resulting from electrodes A M  p
-        Dim GAMNN As Single 'potential resulting from electrodes A M  N-
 
         Dim DX, DZ, DP As Single
         Dim DAP2, DBP2, DAN2, DBN2 As Single
@@ -857,10 +853,7 @@ end_of_pole_pole_loop:
         Dim DANP As Single
         Dim DBNP As Single
         Dim GAMNP As Single 'potential resulting from electrodes A M  p
-        Dim GAMNN As Single 'potential resulting from electrodes A M  N-
 
-        Dim DX As Single
-        Dim DZ, DP As Single
         Dim DAP2, DBP2, DAN2, DBN2 As Single
         Dim GAM As Single
         Dim GBN As Single

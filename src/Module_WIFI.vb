@@ -15,8 +15,6 @@ Module Module_WIFI
     End Function
 
     Public Function link_WIFI() As Boolean
-        Dim bytes(100) As Byte
-
         If (WIFI_socket.Connected = False) Then
 
             ' This flag is set only after a successful Connect. A socket that has been used before
@@ -78,10 +76,9 @@ Module Module_WIFI
         Nbytes = WIFI_socket.Available
 
         If Nbytes > 0 Then
-            Dim N As Integer
             Dim bytes(Nbytes) As Byte
 
-            N = WIFI_socket.Receive(bytes, Nbytes, SocketFlags.None)
+            WIFI_socket.Receive(bytes, Nbytes, SocketFlags.None)
 
         End If
 
@@ -134,8 +131,7 @@ Module Module_WIFI
         Exit Function
     End Function
     Public Sub write_WIFI_data(ByRef Nbytes As Integer, ByRef bytes() As Byte)
-        Dim N As Integer
-        N = WIFI_socket.Send(bytes, 0, Nbytes, SocketFlags.None)
+        WIFI_socket.Send(bytes, 0, Nbytes, SocketFlags.None)
 
     End Sub
 

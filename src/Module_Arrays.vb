@@ -11,9 +11,9 @@ Module Module_Arrays
 
         iabmn = 0
 
-        For i = 1 To CShort(N)
+        For i = 1 To N
             j = i
-            For k = 1 To CShort(Nele)
+            For k = 1 To Nele
                 c1 = k
                 ' Example: j=2, k=1 gives A=1, M=3, N=5, B=7, plotted at x 4 with half spacing 3.
                 c2 = c1 + 3 * j
@@ -62,12 +62,12 @@ next_line:
         NMAX = CInt(N / 1000)  'number of different MN's
         MMAX = N - NMAX * 1000  'number of different n spacings 
 
-        For i = 1 To CShort(NMAX)
+        For i = 1 To NMAX
             ip = i
-            For j = 1 To CShort(MMAX)
+            For j = 1 To MMAX
                 ' N is reused as the n multiple; the packed value has already been read above.
                 N = j
-                For k = 1 To CShort(Nele)
+                For k = 1 To Nele
                     c1 = k
                     ' Example: ip=1, n=2, k=1 gives A=1, M=3, N=4, B=6, plotted at 3.5 with
                     ' 0.25*|4-10| = 1.5.
@@ -121,11 +121,11 @@ next_line:
         NMAX = CInt(N / 1000)  'number of different MN's
         MMAX = N - NMAX * 1000  'number of different n spacings 
 
-        For i = 1 To CShort(MMAX)
+        For i = 1 To MMAX
             ip = i
-            For j = 1 To CShort(NMAX)
+            For j = 1 To NMAX
                 N = j
-                For k = 1 To CShort(Nele)
+                For k = 1 To Nele
                     c1 = k
                     ' Example: ip=1, n=2, k=1 gives A=1, B=2, M=4, N=5. It is plotted at 3, midway
                     ' between dipole centres 1.5 and 4.5, with half spacing 1.5.
@@ -170,9 +170,9 @@ next_line:
 
         iabmn = 0
         NMAX = N
-        For j = 1 To CShort(NMAX)
+        For j = 1 To NMAX
             N = j
-            For k = 1 To CShort(Nele)
+            For k = 1 To Nele
                 c1 = k
                 ' Dipole length equals the gap, e.g. N=2, k=1 gives 1, 3, 5, 7, centre 4, half
                 ' spacing 3.
@@ -216,15 +216,15 @@ end_of_BPBP_loop:
 
         iabmn = 0
         NMAX = N
-        For i = 2 To CShort(NMAX)
+        For i = 2 To NMAX
             j = i
-            For a = 1 To CShort(j - 1)
+            For a = 1 To j - 1
                 N = a
                 ' For total span j, a sets the A-M offset and S the gap from N on to B, so B-A is
                 ' always j+1. Example: j=3, a=1 gives A=1, M=2, N=3, B=5, plotted at 2.75 with
                 ' 1.25.
-                S = CShort(j - N)
-                For k = 1 To CShort(Nele)
+                S = j - N
+                For k = 1 To Nele
                     c1 = k
                     p1 = c1 + N
                     p2 = p1 + 1
@@ -271,10 +271,10 @@ end_of_gradient_loop:
         NMAX = CInt(N / 1000)  'number of different MN's
         MMAX = N - NMAX * 1000  'number of different n spacings 
 
-        For i = 1 To CShort(NMAX)
-            For j = 1 To CShort(MMAX)
-                ip = CShort(j * i)
-                For k = 1 To CShort(Nele)
+        For i = 1 To NMAX
+            For j = 1 To MMAX
+                ip = j * i
+                For k = 1 To Nele
 
                     c = k
                     pp = c + ip
@@ -304,9 +304,9 @@ end_of_gradient_loop:
 
             ' Mirror pass: the potential dipole is on the left and the current electrode to the
             ' right of it. Column 1 still holds the current electrode and column 2 the remote one.
-            For j = 1 To CShort(MMAX)
-                ip = CShort(j * i)
-                For k = 1 To CShort(Nele)
+            For j = 1 To MMAX
+                ip = j * i
+                For k = 1 To Nele
 
                     c1 = -1
                     pp = k
@@ -347,9 +347,9 @@ end_of_pole_dipole_loop:
 
         iabmn = 0
         NMAX = N
-        For j = 1 To CShort(NMAX)
+        For j = 1 To NMAX
             N = j
-            For k = 1 To CShort(Nele)
+            For k = 1 To Nele
                 c1 = k
                 c2 = -1
                 ' B and N are remote (-1); the position is the A-M midpoint with half of A-M.
@@ -545,7 +545,7 @@ end_of_pole_pole_loop:
 
         End Select
 
-        For j = 1 To CShort(Ntilt)
+        For j = 1 To Ntilt
             jx = tilt(j)
             For i = 3 To CShort(Nele - 2)
                 ' Each pair is symmetric about electrode i at offset jx and kept only when both

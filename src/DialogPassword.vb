@@ -4,7 +4,7 @@ Friend Class DialogPassword
     ''' <summary>
     ''' Cancel stores nothing, so earlier distance and bearing values stay in effect.
     ''' </summary>
-    Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_renamed.Click, CancelButton_renamed.Click
+    Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_renamed.Click
         Me.Close()
     End Sub
 

@@ -193,7 +193,7 @@ jump1:
             End If
             Call get_all_NABMN_NAB_info()
         End If
-        mousepointerr = 10000
+        mousepointer = 10000
     End Sub
     Private Sub ComReCalculate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComReCalculate.Click
         Dim ia As Short

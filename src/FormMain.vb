@@ -30,7 +30,7 @@ Public Class FormMain
 
     Private Sub ButtonWIFI_Click(sender As Object, e As EventArgs) Handles ButtonWIFI.Click
         link_WIFI()
-        LabelWIFI.Text = If(is_WIFI_connectted(), "WIFI connected", "WIFI not connected")
+        LabelWIFI.Text = If(is_WIFI_connected(), "WIFI connected", "WIFI not connected")
     End Sub
 
     Private Sub FormMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

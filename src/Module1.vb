@@ -788,7 +788,7 @@ Module Module1
     Public xmaxg As Short
     Public zmaxg As Short
     Public current_max As Single
-    Public mousepointerr As Integer
+    Public mousepointer As Integer
 
     Public N1chABMN As Integer
     ''' <summary>

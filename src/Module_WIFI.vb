@@ -10,7 +10,7 @@ Module Module_WIFI
     ''' because a closed socket object cannot connect again.
     ''' </summary>
     Dim WIFI_socket As Socket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
-    Public Function is_WIFI_connectted() As Boolean
+    Public Function is_WIFI_connected() As Boolean
         Return WIFI_socket.Connected
     End Function
 

@@ -21,7 +21,7 @@ Public Class WifiTests
                       shown = main.LabelWIFI.Text
                   End Sub)
         Assert.Equal("WIFI connected", shown)
-        Assert.False(is_WIFI_connectted())
+        Assert.False(is_WIFI_connected())
     End Sub
 
     <Fact>
@@ -45,7 +45,7 @@ Public Class WifiTests
                       clean_WIFI_buffer()
                       Assert.Equal(0, get_Nbytes_in_WIFI_in_buffer())
                       close_WIFI()
-                      Assert.False(is_WIFI_connectted())
+                      Assert.False(is_WIFI_connected())
                   End Sub)
     End Sub
 

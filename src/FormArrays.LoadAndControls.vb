@@ -78,14 +78,14 @@ Partial Friend Class FormArrays
 		StatusBarArrays.Items.Item(2).Text = "Sampling Time(s): " & time4oneAB
 		
         xs = 20
-        ' Short fields take the rounded Double result. With zlong_Arrays = 500, zs = 400.
+        ' Short fields take the rounded Double result. With zlong_Arrays = 460, zs = 368.
         zs = zlong_Arrays * 4.0# / 5.0#
         ' The drawing width minus a 20-unit margin on each side is split per electrode. For
-        ' example, xlong_Arrays = 680 and total_electrode = 32 give xd = 640 / 32 = 20. A
+        ' example, xlong_Arrays = 900 and total_electrode = 32 give xd = 860 / 32, so 27. A
         ' total_electrode of zero gives an infinite quotient, and converting it to Short throws an
         ' OverflowException.
         xd = ((xlong_Arrays - 2 * xs) / total_electrode)
-        ' This reduces to zs / 40, so zs = 400 gives zd = 10.
+        ' This reduces to zs / 40, so zs = 368 gives zd = 9.
         zd = (zlong_Arrays - (zlong_Arrays - zs)) / 40
 
         ' docheck stays False while the loop below changes check states in code, and becomes True

@@ -58,7 +58,7 @@ Partial Friend Class FormArrays
         ' arrays_posi are indexed from 1, hence ia - 1.
         NGraph4oneArray(ia - 1).Clear(Color.White)
         ' The local xx is still 0 here, so the spacing is the width divided by (electrodes + 6).
-        ' Example: width 760 and 32 electrodes give 20 pixels per electrode.
+        ' Example: width 900 and 32 electrodes give about 23.7 pixels per electrode.
         pixels_per_electrode = (xlong_Arrays - xx) / (total_electrode + 6)
         ' This leaves a 3.5-spacing margin before electrode 1.
         xx = 3.5 * pixels_per_electrode
